@@ -356,7 +356,7 @@ Public Class frmFilz
 
     End Sub
 
-    Private Sub cboAnzahl_TextChanged() Handles cboAnzahl.TextChanged
+    Private Sub cboAnzahl_TextChanged() Handles cboAnzahl.TextChanged, cboAnzahl.SelectedIndexChanged
         ' Values from 0 to 8 are allowed, and a count of 0 makes the chance 0.
         If Val(cboAnzahl.Text) < ANZAHL_MIN Then
             cboAnzahl.Text = 0
@@ -368,7 +368,7 @@ Public Class frmFilz
         End If
     End Sub
 
-    Private Sub cboMonsterItem_TextChanged() Handles cboMonsterItem.TextChanged
+    Private Sub cboMonsterItem_TextChanged() Handles cboMonsterItem.TextChanged, cboMonsterItem.SelectedIndexChanged
 
         ' Items are matched by text, not by index, so the sorted list order does not matter. A new
         ' entry needs both an Add in Load and a branch here.
