@@ -37,6 +37,18 @@ Public Class FrmFilzJobsTests
         Return {f.txtSpieler1, f.txtSpieler2, f.txtSpieler3, f.txtSpieler4, f.txtSpieler5, f.txtSpieler6, f.txtSpieler7, f.txtSpieler8}
     End Function
 
+    Private Function Challenges() As (Box As CheckBox, Percent As TextBox)()
+        Return {(f.chkChallenge1, f.txtChallenge1), (f.chkChallenge2, f.txtChallenge2)}
+    End Function
+
+    ''' <summary>Checks both challenges and enters their percentages.</summary>
+    Private Sub CompleteChallenges(first As String, second As String)
+        ClickOn(f.chkChallenge1)
+        f.txtChallenge1.Text = first
+        ClickOn(f.chkChallenge2)
+        f.txtChallenge2.Text = second
+    End Sub
+
     <Fact>
     Public Sub Start_FillsTheListsAndLoadsTheDefaultSettings()
         Assert.Equal(15, f.cboMonsterItem.Items.Count)
@@ -60,10 +72,7 @@ Public Class FrmFilzJobsTests
         f.txtSpieler8.Text = "250"
         f.txtTruhen.Text = "50"
         f.cboAnzahl.Text = "2"
-        ClickOn(f.chkChallenge1)
-        f.txtChallenge1.Text = "20"
-        ClickOn(f.chkChallenge2)
-        f.txtChallenge2.Text = "30"
+        CompleteChallenges("20", "30")
         ClickOn(f.cmdBerechnen)
         ' 0.05 x 800 / 100 x 2 x (1 + 0.2 + 0.3)
         Assert.Equal("This group has a prospecting (pp) by 800 and thus constructed a 1.2 percent chance to drop the desired items.", f.lblAuswertung.Text)
@@ -117,13 +126,13 @@ Public Class FrmFilzJobsTests
 
     <Fact>
     Public Sub Challenges_CheckingUnlocksUncheckingLocksAndZeroes()
-        For Each c In {(f.chkChallenge1, f.txtChallenge1), (f.chkChallenge2, f.txtChallenge2)}
-            ClickOn(c.Item1)
-            Assert.True(c.Item2.Enabled)
-            c.Item2.Text = "25"
-            ClickOn(c.Item1)
-            Assert.False(c.Item2.Enabled)
-            Assert.Equal("0", c.Item2.Text)
+        For Each c In Challenges()
+            ClickOn(c.Box)
+            Assert.True(c.Percent.Enabled)
+            c.Percent.Text = "25"
+            ClickOn(c.Box)
+            Assert.False(c.Percent.Enabled)
+            Assert.Equal("0", c.Percent.Text)
         Next
     End Sub
 
@@ -181,17 +190,14 @@ Public Class FrmFilzJobsTests
             t.Text = "7"
         Next
         f.txtTruhen.Text = "7"
-        ClickOn(f.chkChallenge1)
-        f.txtChallenge1.Text = "7"
-        ClickOn(f.chkChallenge2)
-        f.txtChallenge2.Text = "7"
+        CompleteChallenges("7", "7")
         ClickOn(f.cmdClear)
         Assert.Equal({"100", "0", "0", "0", "0", "0", "0", "0"}, Players().Select(Function(t) t.Text))
         Assert.Equal("0", f.txtTruhen.Text)
-        For Each c In {(f.chkChallenge1, f.txtChallenge1), (f.chkChallenge2, f.txtChallenge2)}
-            Assert.False(c.Item1.Checked)
-            Assert.Equal("0", c.Item2.Text)
-            Assert.False(c.Item2.Enabled)
+        For Each c In Challenges()
+            Assert.False(c.Box.Checked)
+            Assert.Equal("0", c.Percent.Text)
+            Assert.False(c.Percent.Enabled)
         Next
     End Sub
 
