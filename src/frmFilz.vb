@@ -382,49 +382,47 @@ Public Class frmFilz
         End If
 
         If cboMonsterItem.Text = DROP_1 Then
-            txtMonster.Text = "0.05"
-            ' Some branches use literals instead of the DROP_nC and DROP_nF constants, so changing
-            ' a value means editing both the constant and its branch.
+            txtMonster.Text = DROP_1C
             dFilzsperre = DROP_1F
         ElseIf cboMonsterItem.Text = DROP_2 Then
-            txtMonster.Text = "0.05"
+            txtMonster.Text = DROP_2C
             dFilzsperre = DROP_2F
         ElseIf cboMonsterItem.Text = DROP_3 Then
             txtMonster.Text = DROP_3C
             dFilzsperre = DROP_3F
         ElseIf cboMonsterItem.Text = DROP_4 Then
-            txtMonster.Text = "1.0"
+            txtMonster.Text = DROP_4C
             dFilzsperre = DROP_4F
         ElseIf cboMonsterItem.Text = DROP_5 Then
-            txtMonster.Text = "5.4"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_5C
+            dFilzsperre = DROP_5F
         ElseIf cboMonsterItem.Text = DROP_6 Then
-            txtMonster.Text = "5.4"
+            txtMonster.Text = DROP_6C
             dFilzsperre = DROP_6F
         ElseIf cboMonsterItem.Text = DROP_7 Then
-            txtMonster.Text = "1.0"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_7C
+            dFilzsperre = DROP_7F
         ElseIf cboMonsterItem.Text = DROP_8 Then
-            txtMonster.Text = "1.0"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_8C
+            dFilzsperre = DROP_8F
         ElseIf cboMonsterItem.Text = DROP_9 Then
-            txtMonster.Text = "1.0"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_9C
+            dFilzsperre = DROP_9F
         ElseIf cboMonsterItem.Text = DROP_10 Then
-            txtMonster.Text = "0.5"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_10C
+            dFilzsperre = DROP_10F
         ElseIf cboMonsterItem.Text = DROP_11 Then
-            txtMonster.Text = "0.5"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_11C
+            dFilzsperre = DROP_11F
         ElseIf cboMonsterItem.Text = DROP_12 Then
             txtMonster.Text = DROP_12C
-            dFilzsperre = "800"
+            dFilzsperre = DROP_12F
         ElseIf cboMonsterItem.Text = DROP_13 Then
-            txtMonster.Text = "0.05"
-            dFilzsperre = "800"
+            txtMonster.Text = DROP_13C
+            dFilzsperre = DROP_13F
         ElseIf cboMonsterItem.Text = DROP_14 Then
             txtMonster.Text = DROP_14C
-            dFilzsperre = "800"
+            dFilzsperre = DROP_14F
         End If
 
         ' This final call is needed even with instant mode on: setting txtMonster.Text above
