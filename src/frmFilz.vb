@@ -206,7 +206,7 @@ Public Class frmFilz
         ' Assigning a clamped value raises TextChanged again, and that second pass finds the value
         ' in range and stops. Val reads "-5" as -5, which is reset to 0.
         If Val(txtSpieler1.Text) < FILZ_MIN Then
-            txtSpieler1.Text = 0
+            txtSpieler1.Text = FILZ_MIN
         ElseIf Val(txtSpieler1.Text) > FILZ_MAX Then
             txtSpieler1.Text = FILZ_MAX
         End If
@@ -217,7 +217,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler2_TextChanged() Handles txtSpieler2.TextChanged
         If Val(txtSpieler2.Text) < FILZ_MIN Then
-            txtSpieler2.Text = 0
+            txtSpieler2.Text = FILZ_MIN
         ElseIf Val(txtSpieler2.Text) > FILZ_MAX Then
             txtSpieler2.Text = FILZ_MAX
         End If
@@ -228,7 +228,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler3_TextChanged() Handles txtSpieler3.TextChanged
         If Val(txtSpieler3.Text) < FILZ_MIN Then
-            txtSpieler3.Text = 0
+            txtSpieler3.Text = FILZ_MIN
         ElseIf Val(txtSpieler3.Text) > FILZ_MAX Then
             txtSpieler3.Text = FILZ_MAX
         End If
@@ -239,7 +239,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler4_TextChanged() Handles txtSpieler4.TextChanged
         If Val(txtSpieler4.Text) < FILZ_MIN Then
-            txtSpieler4.Text = 0
+            txtSpieler4.Text = FILZ_MIN
         ElseIf Val(txtSpieler4.Text) > FILZ_MAX Then
             txtSpieler4.Text = FILZ_MAX
         End If
@@ -250,7 +250,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler5_TextChanged() Handles txtSpieler5.TextChanged
         If Val(txtSpieler5.Text) < FILZ_MIN Then
-            txtSpieler5.Text = 0
+            txtSpieler5.Text = FILZ_MIN
         ElseIf Val(txtSpieler5.Text) > FILZ_MAX Then
             txtSpieler5.Text = FILZ_MAX
         End If
@@ -261,7 +261,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler6_TextChanged() Handles txtSpieler6.TextChanged
         If Val(txtSpieler6.Text) < FILZ_MIN Then
-            txtSpieler6.Text = 0
+            txtSpieler6.Text = FILZ_MIN
         ElseIf Val(txtSpieler6.Text) > FILZ_MAX Then
             txtSpieler6.Text = FILZ_MAX
         End If
@@ -272,7 +272,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler7_TextChanged() Handles txtSpieler7.TextChanged
         If Val(txtSpieler7.Text) < FILZ_MIN Then
-            txtSpieler7.Text = 0
+            txtSpieler7.Text = FILZ_MIN
         ElseIf Val(txtSpieler7.Text) > FILZ_MAX Then
             txtSpieler7.Text = FILZ_MAX
         End If
@@ -283,7 +283,7 @@ Public Class frmFilz
 
     Private Sub txtSpieler8_TextChanged() Handles txtSpieler8.TextChanged
         If Val(txtSpieler8.Text) < FILZ_MIN Then
-            txtSpieler8.Text = 0
+            txtSpieler8.Text = FILZ_MIN
         ElseIf Val(txtSpieler8.Text) > FILZ_MAX Then
             txtSpieler8.Text = FILZ_MAX
         End If
@@ -294,7 +294,7 @@ Public Class frmFilz
 
     Private Sub txtMonster_TextChanged() Handles txtMonster.TextChanged
         If Val(txtMonster.Text) < DROP_MIN Then
-            txtMonster.Text = 0.0
+            txtMonster.Text = DROP_MIN
         ElseIf Val(txtMonster.Text) > DROP_MAX Then
             txtMonster.Text = DROP_MAX
         End If
@@ -359,7 +359,7 @@ Public Class frmFilz
     Private Sub cboAnzahl_TextChanged() Handles cboAnzahl.TextChanged, cboAnzahl.SelectedIndexChanged
         ' Values from 0 to 8 are allowed, and a count of 0 makes the chance 0.
         If Val(cboAnzahl.Text) < ANZAHL_MIN Then
-            cboAnzahl.Text = 0
+            cboAnzahl.Text = ANZAHL_MIN
         ElseIf Val(cboAnzahl.Text) > ANZAHL_MAX Then
             cboAnzahl.Text = ANZAHL_MAX
         End If
@@ -435,10 +435,9 @@ Public Class frmFilz
     End Sub
 
     Private Sub txtTruhen_TextChanged() Handles txtTruhen.TextChanged
-        ' This is the same range as the players, 0 to FILZ_MAX, written here as literals.
-        If Val(txtTruhen.Text) < 0.0 Then
-            txtTruhen.Text = 0
-        ElseIf Val(txtTruhen.Text) > 9999.0 Then
+        If Val(txtTruhen.Text) < FILZ_MIN Then
+            txtTruhen.Text = FILZ_MIN
+        ElseIf Val(txtTruhen.Text) > FILZ_MAX Then
             txtTruhen.Text = FILZ_MAX
         End If
         If chkSofort.Checked = True Then
@@ -459,9 +458,9 @@ Public Class frmFilz
     End Sub
 
     Private Sub txtChallenge1_TextChanged() Handles txtChallenge1.TextChanged
-        If Val(txtChallenge1.Text) < 0.0 Then
-            txtChallenge1.Text = 0.0
-        ElseIf Val(txtChallenge1.Text) > 999.0 Then
+        If Val(txtChallenge1.Text) < CHAL_MIN Then
+            txtChallenge1.Text = CHAL_MIN
+        ElseIf Val(txtChallenge1.Text) > CHAL_MAX Then
             txtChallenge1.Text = CHAL_MAX
         End If
         If chkSofort.Checked = True Then
@@ -480,9 +479,9 @@ Public Class frmFilz
     End Sub
 
     Private Sub txtChallenge2_TextChanged() Handles txtChallenge2.TextChanged
-        If Val(txtChallenge2.Text) < 0.0 Then
-            txtChallenge2.Text = 0.0
-        ElseIf Val(txtChallenge2.Text) > 999.0 Then
+        If Val(txtChallenge2.Text) < CHAL_MIN Then
+            txtChallenge2.Text = CHAL_MIN
+        ElseIf Val(txtChallenge2.Text) > CHAL_MAX Then
             txtChallenge2.Text = CHAL_MAX
         End If
         If chkSofort.Checked = True Then
