@@ -103,22 +103,21 @@ Public Class frmFilz
     End Sub
 
     Private Sub cmdBerechnen_Click() Handles cmdBerechnen.Click
-        Dim i As Decimal
-        Dim intChallengeTotal As Decimal
+        Dim dChallengeTotal As Decimal
         Dim dGruppenfilzsperre As Decimal
         Dim dGruppe As Decimal
 
         ' Each challenge percentage adds to a base of 1, so 20 and 30 give 1 + 0.2 + 0.3 = 1.5.
         ' Val reads only a period as the decimal separator and returns 0 for empty or non-numeric
         ' text, so blank fields count as zero.
-        intChallengeTotal = 1 + (Val(txtChallenge1.Text) / DROP_MAX) + (Val(txtChallenge2.Text) / DROP_MAX)
+        dChallengeTotal = 1 + (Val(txtChallenge1.Text) / 100) + (Val(txtChallenge2.Text) / 100)
 
         ' Chest prospecting joins the players' sum, so it also counts toward the required minimum
         ' below.
         dGruppenfilzsperre = Val(txtSpieler1.Text) + Val(txtSpieler2.Text) + Val(txtSpieler3.Text) + Val(txtSpieler4.Text) + Val(txtSpieler5.Text) + Val(txtSpieler6.Text) + Val(txtSpieler7.Text) + Val(txtSpieler8.Text) + Val(txtTruhen.Text)
         ' The chance scales linearly with each factor. Example: drop 0.05, group prospecting 800,
         ' one monster, challenges 20 and 30 give 0.05 × 8 × 1 × 1.5 = 0.6 percent.
-        dGruppe = Val(txtMonster.Text) * (dGruppenfilzsperre / 100) * Val(cboAnzahl.Text) * intChallengeTotal
+        dGruppe = Val(txtMonster.Text) * (dGruppenfilzsperre / 100) * Val(cboAnzahl.Text) * dChallengeTotal
 
         ' Zero means no minimum is known because the drop rate was entered by hand, so no warning
         ' is given.
@@ -130,8 +129,7 @@ Public Class frmFilz
             lblFilzsperre.ForeColor = Color.SteelBlue
         ElseIf dFilzsperre > dGruppenfilzsperre Then
             ' Example: a minimum of 800 against a group total of 650 gives a shortfall of 150.
-            i = dFilzsperre - dGruppenfilzsperre
-            lblFilzsperre.Text = "They lack " & CStr(i) & " prospecting in order to drop the desired item!"
+            lblFilzsperre.Text = "They lack " & (dFilzsperre - dGruppenfilzsperre) & " prospecting in order to drop the desired item!"
             lblFilzsperre.ForeColor = Color.Crimson
             ' This is set after the formula, so the result line reports zero whenever the minimum
             ' is not reached.
